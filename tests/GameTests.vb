@@ -50,12 +50,11 @@ Public Class GameTests
         Ui.Run(Sub()
                    Dim players As New frmPlayers
                    players.Show()
-                   Dim games = Application.OpenForms.OfType(Of frmMain)().Count()
                    Assert.Equal("You must enter Player 1's name before you can continue.", Ui.Answer(AddressOf players.cmdPlay.PerformClick))
                    players.txtpl1name.Text = "Alice"
                    Assert.Equal("You must select Player 1's color before you can continue.", Ui.Answer(AddressOf players.cmdPlay.PerformClick))
                    Assert.True(players.Visible)
-                   Assert.Equal(games, Application.OpenForms.OfType(Of frmMain)().Count())
+                   Assert.Empty(Application.OpenForms.OfType(Of frmMain)())
                End Sub)
     End Sub
 
