@@ -72,11 +72,16 @@ Friend Module Ui
         Return Array.FindIndex({game.imgCRock, game.imgCPaper, game.imgCScissors}, Function(p) p.Visible) + 1
     End Function
 
-    ''' <summary>Plays rock, round after round, until the score is done.</summary>
+    ''' <summary>
+    ''' Plays rock, round after round, until done holds; fails, rather than hangs, when 200 rounds
+    ''' never get there.
+    ''' </summary>
     Sub PlayUntil(game As frmMain, done As Func(Of Boolean))
-        Do
+        For round = 1 To 200
             game.tsbNewGame.PerformClick()
             Answer(AddressOf game.cmdRock.PerformClick)
-        Loop Until done()
+            If done() Then Return
+        Next
+        Assert.Fail("200 rounds never gave the score wanted.")
     End Sub
 End Module
