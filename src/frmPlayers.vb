@@ -39,12 +39,12 @@ Public Class frmPlayers
     End Sub
 
     Private Sub cmdPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPlay.Click
-         ' Only the first missing item is reported; a name of only spaces passes.
-         If txtpl1name.Text = "" Then
+        ' Only the first missing item is reported; a name of only spaces passes.
+        If txtpl1name.Text = "" Then
             MsgBox("You must enter Player 1's name before you can continue.")
         ElseIf SelectedColor1 = False Then
             MsgBox("You must select Player 1's color before you can continue.")
-        Else : callform()
+        Else : CallForm()
         End If
     End Sub
 End Class
